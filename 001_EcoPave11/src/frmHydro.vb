@@ -10,6 +10,11 @@ Public Class frmHydro
     Dim temp_DetTime As String
     Dim temp_GammaS As String
 
+    Public Sub New()
+        InitializeComponent()
+        Form_Initialize_Renamed()
+    End Sub
+
     ''' <summary>
     ''' Sets unit labels and defaults. Metric defaults are the English ones converted, e.g. 16000
     ''' ft^2 x 0.09290304 = 1486.44864 m^2, 1 in. = 25.4 mm, 0.5 in./hr = 12.7 mm/hr.

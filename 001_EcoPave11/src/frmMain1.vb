@@ -892,7 +892,7 @@ Public Class frmMain1
         Dim i, j As Short
         Dim percent_truck As Single
         Dim poisson_u As Single
-        Dim elastic_mod As Single = 2.7 * 10 ^ 6
+        Dim elastic_mod As Single = Val(frmTormetoSlab.ElasticityBox.Text)
         Dim years_n As Single
         Dim SealJT As String
         Dim type_axle As String
@@ -969,9 +969,9 @@ Public Class frmMain1
             End If
             'Fatigue Analysis Equivalent Stress
             For j = 0 To 9
-                Answer(0, j) = tormeto_mdl.EqStrs(slab_h, trial_k, AxleP(0, j), "SA", SealJT)
-                Answer(1, j) = tormeto_mdl.EqStrs(slab_h, trial_k, AxleP(1, j), "TA", SealJT)
-                Answer(2, j) = tormeto_mdl.EqStrs(slab_h, trial_k, AxleP(2, j), "TriA", SealJT)
+                Answer(0, j) = tormeto_mdl.EqStrs(slab_h, trial_k, elastic_mod, AxleP(0, j), "SA", SealJT)
+                Answer(1, j) = tormeto_mdl.EqStrs(slab_h, trial_k, elastic_mod, AxleP(1, j), "TA", SealJT)
+                Answer(2, j) = tormeto_mdl.EqStrs(slab_h, trial_k, elastic_mod, AxleP(2, j), "TriA", SealJT)
             Next j
             'Allowable Axle for Fatigue and Fatigue Percentages
             fatigue_percent_sum = 0
@@ -1010,12 +1010,12 @@ Public Class frmMain1
                 treatment_B = "AGG"
             End If
             For j = 0 To 9
-                ErosionF(0, j) = tormeto_mdl.ErosionFactor(slab_h, trial_k, AxleP(0, j), "SA", SealJT, treatment_B)
-                ErosionF(1, j) = tormeto_mdl.ErosionFactor(slab_h, trial_k, AxleP(1, j), "TA", SealJT, treatment_B)
-                erosion_allow_axle(0, j) = tormeto_mdl.EF_AllowNeq(slab_h, trial_k, AxleP(0, j), "SA", SealJT, treatment_B)
-                erosion_allow_axle(1, j) = tormeto_mdl.EF_AllowNeq(slab_h, trial_k, AxleP(1, j), "TA", SealJT, treatment_B)
-                power(0, j) = tormeto_mdl.EF_Power(slab_h, trial_k, AxleP(0, j), "SA", SealJT, treatment_B)
-                power(1, j) = tormeto_mdl.EF_Power(slab_h, trial_k, AxleP(1, j), "TA", SealJT, treatment_B)
+                ErosionF(0, j) = tormeto_mdl.ErosionFactor(slab_h, trial_k, elastic_mod, AxleP(0, j), "SA", SealJT, treatment_B)
+                ErosionF(1, j) = tormeto_mdl.ErosionFactor(slab_h, trial_k, elastic_mod, AxleP(1, j), "TA", SealJT, treatment_B)
+                erosion_allow_axle(0, j) = tormeto_mdl.EF_AllowNeq(slab_h, trial_k, elastic_mod, AxleP(0, j), "SA", SealJT, treatment_B)
+                erosion_allow_axle(1, j) = tormeto_mdl.EF_AllowNeq(slab_h, trial_k, elastic_mod, AxleP(1, j), "TA", SealJT, treatment_B)
+                power(0, j) = tormeto_mdl.EF_Power(slab_h, trial_k, elastic_mod, AxleP(0, j), "SA", SealJT, treatment_B)
+                power(1, j) = tormeto_mdl.EF_Power(slab_h, trial_k, elastic_mod, AxleP(1, j), "TA", SealJT, treatment_B)
             Next j
             erosion_percent_sum = 0
             'Erosion Total

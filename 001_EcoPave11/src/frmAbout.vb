@@ -1,0 +1,6 @@
+''' <summary>
+''' Names the program; closed with its own close box.
+''' </summary>
+Public Class frmAbout
+
+End Class
