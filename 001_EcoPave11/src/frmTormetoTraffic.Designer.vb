@@ -45,6 +45,7 @@ Partial Class frmTormetoTraffic
         Me.Cancel.Location = New System.Drawing.Point(358, 372)
         Me.Cancel.Name = "Cancel"
         Me.Cancel.Size = New System.Drawing.Size(112, 34)
+        Me.Cancel.TabIndex = 8
         Me.Cancel.Text = "Cancel"
         Me.Cancel.UseVisualStyleBackColor = True
         '
@@ -53,6 +54,7 @@ Partial Class frmTormetoTraffic
         Me.OK.Location = New System.Drawing.Point(142, 372)
         Me.OK.Name = "OK"
         Me.OK.Size = New System.Drawing.Size(112, 34)
+        Me.OK.TabIndex = 7
         Me.OK.Text = "OK"
         Me.OK.UseVisualStyleBackColor = True
         '
