@@ -39,17 +39,28 @@ Public Class JobTests
         Return ReportLines().First(Function(l) l.Trim().StartsWith(start))
     End Function
 
-    ''' <summary>Clicks the menu item and waits, as a user does, until the dialog it shows is active.</summary>
-    Private Shared Sub Open(ByVal item As MenuItem, ByVal dialog As Form)
+    ''' <summary>Does the action and waits, as a user does, until the window is active.</summary>
+    Private Shared Sub UntilActive(ByVal window As Form, ByVal action As Action)
         Dim active As Boolean
         Dim activated As EventHandler = Sub() active = True
-        AddHandler dialog.Activated, activated
-        item.PerformClick()
+        AddHandler window.Activated, activated
+        action()
         Dim until As Date = Now.AddSeconds(5)
         Do Until active Or Now > until
             Application.DoEvents()
         Loop
-        RemoveHandler dialog.Activated, activated
+        RemoveHandler window.Activated, activated
+    End Sub
+
+    ''' <summary>Clicks the menu item and waits until the dialog it shows is active.</summary>
+    Private Shared Sub Open(ByVal item As MenuItem, ByVal dialog As Form)
+        UntilActive(dialog, AddressOf item.PerformClick)
+    End Sub
+
+    ''' <summary>Switches to the main window and back to the dialog.</summary>
+    Private Shared Sub SwitchAwayAndBack(ByVal dialog As Form)
+        UntilActive(Main, AddressOf Main.Activate)
+        UntilActive(dialog, AddressOf dialog.Activate)
     End Sub
 
     ''' <summary>The report's figures on the line that starts with the given text.</summary>
@@ -167,6 +178,7 @@ Public Class JobTests
         Dim slab = Forms.frmTormetoSlab
         Open(Main.mnuPavementData, slab)
         slab.ThicknessBox.Text = "12"
+        SwitchAwayAndBack(slab)
         slab.Cancel.PerformClick()
         Assert.That(slab.Visible Or slab.ThicknessBox.Text <> "9.5", [Is].False)
 
@@ -191,6 +203,7 @@ Public Class JobTests
         Dim traffic = Forms.frmTormetoTraffic
         Open(Main.mnuTrafficData, traffic)
         traffic.ADT_V.Text = "5"
+        SwitchAwayAndBack(traffic)
         traffic.Cancel.PerformClick()
         Assert.That(traffic.Visible Or traffic.ADT_V.Text <> "1000", [Is].False)
 
@@ -207,6 +220,13 @@ Public Class JobTests
         Assert.That(ReportLine("Average Daily Traffic (ADT) ="), Does.EndWith("= 2000"))
         ' Twice the trucks of the default 1000: 2 x 315 expected 30-kip single axles.
         Assert.That(AxleRows("Single Axle")(0)(1), [Is].EqualTo("630"))
+
+        traffic.grow_V.Text = "0"
+        traffic.Years_V.Text = "10"
+        traffic.OK.PerformClick()
+        Main.mnuFatigueAnalysis.PerformClick()
+        ' No growth: ten years of the same 200 trucks a day, 0.58 30-kip single axles per 1000.
+        Assert.That(AxleRows("Single Axle")(0)(1), [Is].EqualTo("212"))
     End Sub
 
     <Test>
@@ -214,6 +234,7 @@ Public Class JobTests
         Dim hydro = Forms.frmHydro
         Open(Main.mnuHydroDesignInputs, hydro)
         hydro.Ap_V.Text = "5"
+        SwitchAwayAndBack(hydro)
         hydro.Cancel.PerformClick()
         Assert.That(hydro.Visible Or hydro.Ap_V.Text <> "16000", [Is].False)
 
@@ -221,6 +242,9 @@ Public Class JobTests
         hydro.Precip_V.Text = "-"
         Click(hydro.OK, "OK")
         Assert.That(hydro.Visible And hydro.Precip_V.Text = "1")
+        hydro.GammaS_V.Text = "x"
+        Click(hydro.OK, "OK")
+        Assert.That(hydro.Visible And hydro.GammaS_V.Text = "40")
         hydro.Ap_V.Text = "0.5"
         Using modal As New ModalAnswer("No", "OK")
             hydro.OK.PerformClick()
@@ -234,6 +258,7 @@ Public Class JobTests
         Dim axle = Forms.frmTormetoAxle
         Open(Main.mnuInputAxles, axle)
         axle.ssingle_V(4).Text = "1"
+        SwitchAwayAndBack(axle)
         axle.cancel.PerformClick()
         Assert.That(axle.Visible Or axle.ssingle_V(4).Text <> "9.83", [Is].False)
 
@@ -245,6 +270,16 @@ Public Class JobTests
         axle.tridem_V(0).Text = "many"
         Click(axle.ok, "OK")
         Assert.That(axle.Visible And axle.tridem_V(0).Text = "0.00")
+
+        ' A bad later row keeps the dialog up and rolls back that row only; rows after it stay
+        ' edited, and Cancel still restores them.
+        axle.ssingle_V(3).Text = "x"
+        axle.ssingle_V(5).Text = "7"
+        Click(axle.ok, "OK")
+        SwitchAwayAndBack(axle)
+        Assert.That(axle.Visible And axle.ssingle_V(3).Text = "5.92" And axle.ssingle_V(5).Text = "7")
+        axle.cancel.PerformClick()
+        Assert.That(axle.ssingle_V(5).Text, [Is].EqualTo("21.67"))
     End Sub
 
     <TestCase("mnuLight", False, "22", "0.96", "4", "0.00", "6")>
@@ -297,6 +332,13 @@ Public Class JobTests
             Next
         Next
         Assert.That(DamageSum(), [Is].EqualTo(sum).Within(0.1))
+
+        ' In metric units the stress and the rupture modulus are both in kPa.
+        NewProgram()
+        Click(Main.mnuMetricOption, "OK")
+        Click(Main.mnuFatigueAnalysis)
+        Dim first As String() = AxleRows("Single Axle")(0)
+        Assert.That(Val(first(3)), [Is].EqualTo(Val(first(2)) / Val(Forms.frmTormetoSlab.RuptureBox.Text)).Within(0.001))
     End Sub
 
     <Test>
@@ -314,6 +356,13 @@ Public Class JobTests
         slab.ThicknessBox.Text = "7.5"
         Click(Main.mnuFatigueAnalysis, "OK")
         Assert.That(DamageSum(), [Is].GreaterThanOrEqualTo(100))
+
+        ' With no traffic every slab passes: the search stops at the least thickness, 4 in.
+        Forms.frmTormetoTraffic.ADT_V.Text = "0"
+        Using modal As New ModalAnswer("OK")
+            Main.mnuComputeSlabThickness.PerformClick()
+            Assert.That(modal.Messages, [Is].EqualTo({"The Recommended Minimum Slab Thickness is :  4.00  in."}))
+        End Using
     End Sub
 
     <Test>

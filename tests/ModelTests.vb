@@ -21,6 +21,12 @@ Public Class ModelTests
     End Sub
 
     <Test>
+    Public Sub ErosionFactor_FromThePressureUnderTheSlab()
+        ' The pressure k1 * defl is 4.861 psi: Log10(11111 * (0.896 * 4.861)^2 * 0.9984 / (10 * 200^0.73)).
+        Assert.That(tormeto_mdl.ErosionFactor(10, 200, 4000000, 18, "SA", "NS", "AGG"), [Is].EqualTo(2.643444).Within(0.000001))
+    End Sub
+
+    <Test>
     Public Sub EF_AllowNeq_CutsOffAtNineAndDividesByTheLoadSafetyFactor()
         ' C*J is 7.87 here: at or below 9 the count is one billion.
         Assert.That(tormeto_mdl.EF_AllowNeq(10, 200, 4000000, 18, "SA", "NS", "DOW"), [Is].EqualTo(1000000000.0))

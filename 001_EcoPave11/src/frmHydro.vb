@@ -90,7 +90,7 @@ Public Class frmHydro
 
         ' Any non-numeric or negative value rejects the whole entry. The form stays open and every
         ' box returns to the last accepted value.
-        If IsNumeric(Ap_V.Text) = False Or IsNumeric(Precip_V.Text) = False Or IsNumeric(Ab_V.Text) = False Or IsNumeric(DetTime_V.Text) = False Or IsNumeric(Permb_V.Text) = False Or Val(Ap_V.Text) < 0 Or Val(GammaS_V.Text) < 0 Or Val(Ab_V.Text) < 0 Or Val(DetTime_V.Text) < 0 Or Val(Permb_V.Text) < 0 Or Val(Precip_V.Text) < 0 Then
+        If IsNumeric(Ap_V.Text) = False Or IsNumeric(GammaS_V.Text) = False Or IsNumeric(Precip_V.Text) = False Or IsNumeric(Ab_V.Text) = False Or IsNumeric(DetTime_V.Text) = False Or IsNumeric(Permb_V.Text) = False Or Val(Ap_V.Text) < 0 Or Val(GammaS_V.Text) < 0 Or Val(Ab_V.Text) < 0 Or Val(DetTime_V.Text) < 0 Or Val(Permb_V.Text) < 0 Or Val(Precip_V.Text) < 0 Then
 
             Show()
 
@@ -133,9 +133,10 @@ Public Class frmHydro
     End Sub
 
     '  When this screen is launched we want to store the default values in the temporary variables just in case the user cancels
-    Private Sub frmHydro_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' The snapshot is retaken on every activation, so cancel returns to the values shown when
-        ' the form was last activated.
+    Private Sub frmHydro_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' The snapshot is taken each time the form is shown, not when it only regains focus, so
+        ' cancel returns to the values shown when the form was opened or last accepted.
+        If Not Me.Visible Then Exit Sub
         temp_Ap = Ap_V.Text
         temp_Ab = Ab_V.Text
         temp_Precip = Precip_V.Text

@@ -71,110 +71,114 @@ Public Class frmMain1
 
             'Open the file selected
             objReader = My.Computer.FileSystem.OpenTextFileReader(sFileName)
+            ' Closed in Finally, so a file that ends early or breaks the parser is not left open.
+            Try
 
-            Dim input As String = ""
+                Dim input As String = ""
 
-            input = objReader.ReadLine
-            'US or SI?
-            If input = "****ENG****" Then
-                si_check = False
-                cis_load()
-                Me.mnuEnglishOption.Checked = True
-                Me.mnuMetricOption.Checked = False
-            ElseIf input = "****SI****" Then
-                si_check = True
-                si_load()
-                Me.mnuEnglishOption.Checked = False
-                Me.mnuMetricOption.Checked = True
-            End If
-            ' Skips the blank line, then reads the section header.
-            input = objReader.ReadLine
-            input = objReader.ReadLine
-            ' The slab and traffic block is read only when the header matches.
-            If input = "***EcoPave***" Then
-                ' Each lone ReadLine in this block skips a blank separator line written by the
-                ' save routine.
                 input = objReader.ReadLine
-                input = objReader.ReadLine
-                frmTormetoSlab.ThicknessBox.Text = input
-                input = objReader.ReadLine
-                frmTormetoSlab.SupportBox.Text = input
-                input = objReader.ReadLine
-                frmTormetoSlab.RuptureBox.Text = input
-                input = objReader.ReadLine
-                input = objReader.ReadLine
-                If input = "Yes" Then
-                    frmTormetoSlab.Option1.Checked = True
-                Else
-                    frmTormetoSlab.Option2.Checked = True
+                'US or SI?
+                If input = "****ENG****" Then
+                    si_check = False
+                    cis_load()
+                    Me.mnuEnglishOption.Checked = True
+                    Me.mnuMetricOption.Checked = False
+                ElseIf input = "****SI****" Then
+                    si_check = True
+                    si_load()
+                    Me.mnuEnglishOption.Checked = False
+                    Me.mnuMetricOption.Checked = True
                 End If
+                ' Skips the blank line, then reads the section header.
                 input = objReader.ReadLine
-                If input = "Yes" Then
-                    frmTormetoSlab.OptDowelYes.Checked = True
-                Else
-                    frmTormetoSlab.optDowelNo.Checked = True
+                input = objReader.ReadLine
+                ' The slab and traffic block is read only when the header matches.
+                If input = "***EcoPave***" Then
+                    ' Each lone ReadLine in this block skips a blank separator line written by the
+                    ' save routine.
+                    input = objReader.ReadLine
+                    input = objReader.ReadLine
+                    frmTormetoSlab.ThicknessBox.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoSlab.SupportBox.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoSlab.RuptureBox.Text = input
+                    input = objReader.ReadLine
+                    input = objReader.ReadLine
+                    If input = "Yes" Then
+                        frmTormetoSlab.Option1.Checked = True
+                    Else
+                        frmTormetoSlab.Option2.Checked = True
+                    End If
+                    input = objReader.ReadLine
+                    If input = "Yes" Then
+                        frmTormetoSlab.OptDowelYes.Checked = True
+                    Else
+                        frmTormetoSlab.optDowelNo.Checked = True
+                    End If
+                    input = objReader.ReadLine
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.ADT_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.TD_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.grow_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.DD_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.LD_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.R1_V.Text = input
+                    input = objReader.ReadLine
+                    frmTormetoTraffic.Years_V.Text = input
+                    input = objReader.ReadLine
                 End If
-                input = objReader.ReadLine
-                input = objReader.ReadLine
-                frmTormetoTraffic.ADT_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.TD_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.grow_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.DD_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.LD_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.R1_V.Text = input
-                input = objReader.ReadLine
-                frmTormetoTraffic.Years_V.Text = input
-                input = objReader.ReadLine
-            End If
 
-            Dim i As Short
-            ' Reads ten axle rows. WriteLine wrote each row as six quoted, comma-separated values,
-            ' and the parser strips the quotes.
-            For i = 0 To 9
-                Dim myString As String = objReader.ReadLine
-                Dim MyReader As New FileIO.TextFieldParser( _
-                                New System.IO.StringReader(myString))
-                MyReader.HasFieldsEnclosedInQuotes = True
-                MyReader.SetDelimiters(",")
-                Dim currentRow As String()
-                Dim currentField() As String
-                ' Holds exactly six fields. A shorter row leaves the later slots Nothing.
-                currentField = New String(5) {}
-                Dim y As Integer = 0
+                Dim i As Short
+                ' Reads ten axle rows. WriteLine wrote each row as six quoted, comma-separated values,
+                ' and the parser strips the quotes.
+                For i = 0 To 9
+                    Dim myString As String = objReader.ReadLine
+                    Dim MyReader As New FileIO.TextFieldParser( _
+                                    New System.IO.StringReader(myString))
+                    MyReader.HasFieldsEnclosedInQuotes = True
+                    MyReader.SetDelimiters(",")
+                    Dim currentRow As String()
+                    Dim currentField() As String
+                    ' Holds exactly six fields. A shorter row leaves the later slots Nothing.
+                    currentField = New String(5) {}
+                    Dim y As Integer = 0
 
-                While Not MyReader.EndOfData
-                    currentRow = MyReader.ReadFields()
-                    For Each fieldValue As String In currentRow
-                        currentField(y) = fieldValue
-                        y = y + 1
-                    Next
-                End While
-                frmTormetoAxle.ssingle(i).Text = currentField(0)
-                frmTormetoAxle.ssingle_V(i).Text = currentField(1)
-                frmTormetoAxle.tandem(i).Text = currentField(2)
-                frmTormetoAxle.tandem_V(i).Text = currentField(3)
-                frmTormetoAxle.tridem(i).Text = currentField(4)
-                frmTormetoAxle.tridem_V(i).Text = currentField(5)
-                MyReader.Close()
-            Next
-            ' Skips the blank line before the six hydrological values.
-            input = objReader.ReadLine
-            frmHydro.Ap_V.Text = objReader.ReadLine
-            frmHydro.Ab_V.Text = objReader.ReadLine
-            frmHydro.Precip_V.Text = objReader.ReadLine
-            frmHydro.DetTime_V.Text = objReader.ReadLine
-            frmHydro.Permb_V.Text = objReader.ReadLine
-            frmHydro.GammaS_V.Text = objReader.ReadLine
+                    While Not MyReader.EndOfData
+                        currentRow = MyReader.ReadFields()
+                        For Each fieldValue As String In currentRow
+                            currentField(y) = fieldValue
+                            y = y + 1
+                        Next
+                    End While
+                    frmTormetoAxle.ssingle(i).Text = currentField(0)
+                    frmTormetoAxle.ssingle_V(i).Text = currentField(1)
+                    frmTormetoAxle.tandem(i).Text = currentField(2)
+                    frmTormetoAxle.tandem_V(i).Text = currentField(3)
+                    frmTormetoAxle.tridem(i).Text = currentField(4)
+                    frmTormetoAxle.tridem_V(i).Text = currentField(5)
+                    MyReader.Close()
+                Next
+                ' Skips the blank line before the six hydrological values.
+                input = objReader.ReadLine
+                frmHydro.Ap_V.Text = objReader.ReadLine
+                frmHydro.Ab_V.Text = objReader.ReadLine
+                frmHydro.Precip_V.Text = objReader.ReadLine
+                frmHydro.DetTime_V.Text = objReader.ReadLine
+                frmHydro.Permb_V.Text = objReader.ReadLine
+                frmHydro.GammaS_V.Text = objReader.ReadLine
 
-            ' Reads the blank line before the end marker. The marker itself is never read or
-            ' checked.
-            input = objReader.ReadLine
-            objReader.Close()
+                ' Reads the blank line before the end marker. The marker itself is never read or
+                ' checked.
+                input = objReader.ReadLine
+            Finally
+                objReader.Close()
+            End Try
             MsgBox(sFileName & "  Loaded!")
         End If
     End Sub
@@ -659,7 +663,8 @@ Public Class frmMain1
                 TORMETO_calc_data(trial_h3)
             Loop Until (fatigue_percent_sum < 100 And erosion_percent_sum < 100)
         Else
-            ' The start passes, so the slab is thinned until a sum fails. trial_h2 keeps the last
+            ' The start passes, so the slab is thinned until a sum fails or the slab falls below
+            ' the least thickness that Pavement Data takes (4 in, 10.16 cm). trial_h2 keeps the last
             ' passing thickness.
             Do
                 trial_h2 = trial_h3
@@ -669,7 +674,7 @@ Public Class frmMain1
                     trial_h3 = trial_h3 - 0.5
                 End If
                 TORMETO_calc_data(trial_h3)
-            Loop Until (fatigue_percent_sum >= 100 Or erosion_percent_sum >= 100)
+            Loop Until (fatigue_percent_sum >= 100 Or erosion_percent_sum >= 100 Or trial_h3 < If(si_check, 10.16, 4))
             ' Steps back to the last passing thickness and recomputes, so the arrays the report
             ' prints belong to the recommended thickness rather than the failing one.
             trial_h3 = trial_h2
@@ -859,6 +864,7 @@ Public Class frmMain1
             .Ap.Text = "Pervious Concrete Area, ft^2"
             .Ab.Text = "Non-Pervious Area to be Drained, ft^2"
             .Precip.Text = "Design Storm Precipitation, in."
+            .Permb.Text = "Permeability/Infiltration Rate Of Soil, in./hr"
         End With
     End Sub
 
@@ -929,11 +935,11 @@ Public Class frmMain1
         resilient_e = (elastic_mod * slab_h ^ 3 / (12 * (1 - tire_p ^ 2) * trial_k)) ^ 0.25
         ' Compound growth factor over the design period. At 4% growth for 20 years, (1.04^20 - 1)
         ' / 0.04 = (2.191 - 1) / 0.04 ≈ 29.78. A rate of zero or less skips the formula, which
-        ' avoids dividing by zero, and uses a flat 20 whatever the years entered.
+        ' avoids dividing by zero, and uses the years entered, the formula's limit at zero growth.
         If ratio_f > 0 Then
             history_effect = ((1 + ratio_f) ^ years_n - 1) / ratio_f
         Else
-            history_effect = 20
+            history_effect = years_n
         End If
 
         ' Truck traffic over the period, in thousands. With ADT 1000 at 10% trucks, total_ADT is
@@ -1152,7 +1158,8 @@ Public Class frmMain1
                         ' Equivalent stress is held in psi; multiplying by 6.89 shows it in kPa.
                         Print(1, SPC(5), VB6.Format(VB6.Format(Answer(i, j) * 6.89, "0.0"), "@@@@@@@"))
                     End If
-                    Print(1, SPC(4), VB6.Format(VB6.Format(Answer(i, j) / Val(frmTormetoSlab.RuptureBox.Text), "0.000"), "@@"))
+                    ' Metric rupture modulus is in kPa, so the psi stress is converted to kPa first.
+                    Print(1, SPC(4), VB6.Format(VB6.Format(Answer(i, j) * If(si_check, 6.89, 1) / Val(frmTormetoSlab.RuptureBox.Text), "0.000"), "@@"))
                     If (fatigue_allow_axle(i, j) >= 100000000.0#) Then
                         Print(1, SPC(2), VB6.Format("Unlimited", "@@@@@@@@@@@@"))
                     Else

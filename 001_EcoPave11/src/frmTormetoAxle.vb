@@ -19,8 +19,8 @@ Friend Class frmTormetoAxle
 	
 	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cancel.Click
 		
-		' Every row is restored from the snapshot taken at the last activation or the last passing
-		' OK row.
+		' Every row is restored from the snapshot taken when the dialog was last shown or at the
+		' last passing OK row.
 		Me.Hide()
 		Dim counter As Short
 		For counter = 0 To 9
@@ -35,11 +35,12 @@ Friend Class frmTormetoAxle
 	End Sub
 	
 	''' <summary>
-	''' This runs on every activation, not only on the first show. The restore point is whatever the
-	''' boxes hold each time the dialog gains focus.
+	''' This runs each time the dialog is shown, not when it only regains focus, so edits made before
+	''' switching away or before a message closes are not taken as the restore point.
 	''' </summary>
-	Private Sub frmTormetoAxle_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub frmTormetoAxle_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
 		
+		If Not Me.Visible Then Exit Sub
 		Dim counter As Short
 		For counter = 0 To 9
 			temp_ssingle(counter) = ssingle(counter).Text
@@ -125,9 +126,9 @@ Friend Class frmTormetoAxle
 			Next 
 		End If
 		
-		' Rows are checked in order. Each passing row is copied into the snapshot and the form is
-		' hidden. The first failing row is reset from the snapshot and the form is shown again.
-		' Rows after it are neither checked nor committed.
+		' Rows are checked in order. Each passing row is copied into the snapshot, and the form is
+		' hidden once the last row passes. The first failing row is reset from the snapshot and the
+		' form stays up. Rows after it are neither checked nor committed.
 		For counter = 0 To 9
 			If Not (IsNumeric(ssingle(counter).Text)) Or Not (IsNumeric(ssingle_V(counter).Text)) Or Not (IsNumeric(tandem(counter).Text)) Or Not (IsNumeric(tandem_V(counter).Text)) Or Not (IsNumeric(tridem(counter).Text)) Or Not (IsNumeric(tridem_V(counter).Text)) Then
 				Me.Show()
@@ -154,7 +155,7 @@ Friend Class frmTormetoAxle
 				temp_tandem_v(counter) = tandem_V(counter).Text
 				temp_tridem(counter) = tridem(counter).Text
 				temp_tridem_v(counter) = tridem_V(counter).Text
-				Me.Hide()
+				If counter = 9 Then Me.Hide()
 			End If
 		Next 
 		

@@ -31,9 +31,10 @@ Friend Class frmTormetoSlab
     End Sub
 
 	''' <summary>
-	''' Each activation snapshots the inputs that Cancel and a rejected OK restore.
+	''' Each showing snapshots the inputs that Cancel and a rejected OK restore.
 	''' </summary>
-	Private Sub frmTormetoSlab_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub frmTormetoSlab_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
+		If Not Me.Visible Then Exit Sub
 		temp_h1 = ThicknessBox.Text
 		temp_k1 = SupportBox.Text
 		temp_sc = RuptureBox.Text

@@ -31,9 +31,9 @@ Public Class frmTormetoTraffic
         RestoreValues()
     End Sub
 
-    '  When this screen is launched we store the values shown in case the user cancels
-    Private Sub frmTormetoTraffic_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
-        StoreValues()
+    '  When this screen is shown we store the values shown in case the user cancels
+    Private Sub frmTormetoTraffic_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then StoreValues()
     End Sub
 
     Private Sub StoreValues()

@@ -26,10 +26,11 @@ Partial Friend Class frmTormetoSlab
 	End Sub
 	
 	''' <summary>
-	''' Activated fires every time the dialog regains focus, so this snapshot also takes in edits
-	''' made before switching away; Cancel restores to the latest activation, not the first.
+	''' Each showing snapshots the inputs that Cancel and a rejected OK restore; regaining focus
+	''' does not, so edits made before switching away are not taken in.
 	''' </summary>
-	Private Sub frmTormetoSlab_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+	Private Sub frmTormetoSlab_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.VisibleChanged
+		If Not Me.Visible Then Exit Sub
 		temp_h1 = h1_V.Text
 		temp_k1 = k1_V.Text
 		temp_sc = Sc_V.Text
@@ -78,11 +79,11 @@ Partial Friend Class frmTormetoSlab
 			Sc_V.Text = Input_var_chk(Sc_V.Text, "Sc", 250, 700)
 			E1_V.Text = Input_var_chk(E1_V.Text, "E", 1500000, 5000000)
 		Else
-			' Metric ranges are the English ones converted, e.g. 4–20 in × 2.54 = 10.16–50.8 cm
-			' and 20–1000 psi/in × 0.271 = 5.42–271 kPa/mm.
+			' Metric ranges are the English ones converted, e.g. 4–20 in × 2.54 = 10.16–50.8 cm,
+			' 20–1000 psi/in × 0.271 = 5.42–271 kPa/mm and 250–700 psi × 6.89 = 1722.5–4823 kPa.
 			h1_V.Text = Input_var_chk(h1_V.Text, "h1", 10.16F, 50.8F)
 			k1_V.Text = Input_var_chk(k1_V.Text, "k", 5.42F, 271)
-			Sc_V.Text = Input_var_chk(Sc_V.Text, "Sc", 2756, 13780)
+			Sc_V.Text = Input_var_chk(Sc_V.Text, "Sc", 1722.5F, 4823)
 			E1_V.Text = Input_var_chk(E1_V.Text, "E", 10335, 34450)
 		End If
 		
