@@ -234,7 +234,6 @@ Public Class JobTests
         Dim hydro = Forms.frmHydro
         Open(Main.mnuHydroDesignInputs, hydro)
         hydro.Ap_V.Text = "5"
-        SwitchAwayAndBack(hydro)
         hydro.Cancel.PerformClick()
         Assert.That(hydro.Visible Or hydro.Ap_V.Text <> "16000", [Is].False)
 
