@@ -208,9 +208,9 @@ Module tormeto_mdl
         'Calculate power
         Dim pw As Double = 268.7 * (k1 * defl) ^ 2 / (h1 * k1 ^ 0.73)
 
-        'Calculate erosion factor from the pressure k1 * defl (pw is that pressure already squared
-        'and divided by h1 * k1 ^ 0.73)
-        ErosionFactor = Log10(11111 * (0.896 * k1 * defl) ^ 2 * C / (h1 * k1 ^ 0.73))
+        'Calculate erosion factor: 11111 * (0.896 * k1 * defl) ^ 2 * C / (h1 * k1 ^ 0.73), with the
+        'squared, normalised pressure taken from pw, which is 268.7 times it
+        ErosionFactor = Log10(11111 * 0.896 ^ 2 * C * pw / 268.7)
     End Function
 
     '------------------------------------------------------------------------------------------
