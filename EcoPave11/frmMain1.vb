@@ -54,7 +54,6 @@ Public Class frmMain1
         Dim openFileDialog1 As New OpenFileDialog()
 
         Dim sFileName As String       ' Filename
-        Dim sRecord As String         ' Record data from file
         Dim objReader As System.IO.StreamReader
 
         openFileDialog1.InitialDirectory = "..\"
@@ -642,7 +641,7 @@ Public Class frmMain1
     ''' </summary>
     Private Sub mnuComputeSlabThickness_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuComputeSlabThickness.Click
         Dim MyString1 As String
-        Dim trial_h1, trial_h2 As Single
+        Dim trial_h2 As Single
         Dim trial_h3 As Single
 
         fatigue_check = True
@@ -888,30 +887,19 @@ Public Class frmMain1
         End With
     End Sub
     Private Sub TORMETO_calc_data(ByRef trial_h As Single)
-        Dim tire_p As Single
-        Dim surface_type As String
         Dim total_ESAL As Single
-        Dim resilient_e, passfuture_f As Single
+        Dim passfuture_f As Single
         Dim ratio_f As Single
         Dim percent_DD, percent_LD As Single
-        Dim number_axle As Short
         Dim i, j As Short
-        Dim percent_truck As Single
-        Dim poisson_u As Single
         Dim elastic_mod As Single = Val(frmTormetoSlab.ElasticityBox.Text)
         Dim years_n As Single
         Dim SealJT As String
-        Dim type_axle As String
         Dim history_effect, trial_k, trial_sc As Single
-        Dim JTS_option As String
         Dim treatment_B As String
-        Dim erosion_axle As Single
-        Dim fatigue_axle As Single
         Dim total_ADT As Single
         Dim slab_h As Single
 
-        tire_p = 0.15
-        poisson_u = 0.15
         ' The two percentages enter total_ESAL only as a product, so which box feeds which
         ' variable does not change the result.
         percent_DD = Val(frmTormetoTraffic.LD_V.Text) / 100
@@ -932,7 +920,6 @@ Public Class frmMain1
         years_n = Val(frmTormetoTraffic.Years_V.Text)
         total_ADT = Val(frmTormetoTraffic.ADT_V.Text) * Val(frmTormetoTraffic.TD_V.Text) / 100
 
-        resilient_e = (elastic_mod * slab_h ^ 3 / (12 * (1 - tire_p ^ 2) * trial_k)) ^ 0.25
         ' Compound growth factor over the design period. At 4% growth for 20 years, (1.04^20 - 1)
         ' / 0.04 = (2.191 - 1) / 0.04 ≈ 29.78. A rate of zero or less skips the formula, which
         ' avoids dividing by zero, and uses the years entered, the formula's limit at zero growth.
@@ -1043,8 +1030,7 @@ Public Class frmMain1
     ''' layout.
     ''' </summary>
     Private Sub ReportText()
-        Dim strLine, strReports, sLine, Filename
-        Dim crlf As String = vbCrLf
+        Dim strReports, sLine, Filename
 
         strReports = ""
         Randomize()
@@ -1059,7 +1045,7 @@ Public Class frmMain1
 
         Do While Not EOF(1)
             sLine = LineInput(1)
-            strReports = strReports & sLine & crlf
+            strReports = strReports & sLine & vbCrLf
         Loop
         FileClose(1)
 
