@@ -900,10 +900,8 @@ Public Class frmMain1
         Dim total_ADT As Single
         Dim slab_h As Single
 
-        ' The two percentages enter total_ESAL only as a product, so which box feeds which
-        ' variable does not change the result.
-        percent_DD = Val(frmTormetoTraffic.LD_V.Text) / 100
-        percent_LD = Val(frmTormetoTraffic.DD_V.Text) / 100
+        percent_LD = Val(frmTormetoTraffic.LD_V.Text) / 100
+        percent_DD = Val(frmTormetoTraffic.DD_V.Text) / 100
         ratio_f = Val(frmTormetoTraffic.grow_V.Text) / 100
         slab_h = trial_h
         trial_k = Val(frmTormetoSlab.SupportBox.Text)
@@ -930,8 +928,8 @@ Public Class frmMain1
         End If
 
         ' Truck traffic over the period, in thousands. With ADT 1000 at 10% trucks, total_ADT is
-        ' 100, and 100 × 365 × 0.5 × 1.0 × 29.78 / 1000 ≈ 543.5.
-        total_ESAL = total_ADT * 365 * percent_DD * percent_LD * history_effect / 1000
+        ' 100, and 100 × 365 × 1.0 × 0.5 × 29.78 / 1000 ≈ 543.5.
+        total_ESAL = total_ADT * 365 * percent_LD * percent_DD * history_effect / 1000
         'Single Axle
         For j = 0 To 9
             AxleP(0, j) = Val(frmTormetoAxle.ssingle(j).Text)
