@@ -1228,7 +1228,7 @@ Public Class frmMain1
             Else
                 PrintLine(1, SPC(10), "Storm Intensity (or Design Storm Precipitation), mm = " & VB6.Format(VB6.Format(Intensity * 25.4, "0.0"), "@@@@@@@@@@@@"))
                 ' 0.0283168 m³ per ft³. Thickness below uses 2.54 cm per in.
-                PrintLine(1, SPC(10), "Volume of Water to be Processed, m^3 = " & VB6.Format(VB6.Format(Volume1 * 0.028316846592000004, "0.0"), "@@@@@@@@@@@@"))
+                PrintLine(1, SPC(10), "Volume of Water to be Processed, m^3 = " & VB6.Format(VB6.Format(Volume1 * 0.028316846592, "0.0"), "@@@@@@@@@@@@"))
                 PrintLine(1, SPC(10), "Thickness of the Subbase/Reservoir, cm = " & VB6.Format(VB6.Format(hs * 2.54, "0.00"), "@@@@@@@@@@@@"))
             End If
 

@@ -48,18 +48,18 @@ Friend Class frmTormetoSlab
 			ThicknessLabel.Text = "Trial Thickness, h (in)"
 			SupportLabel.Text = "Subgrade Modulus, k (psi/in)"
 			RuptureLabel.Text = "Modulus of Rupture, Sc (psi)"
-			ThicknessBox.Text = CStr(CDbl(9.5))
-			SupportBox.Text = CStr(CDbl(130))
-			RuptureBox.Text = CStr(CDbl(650))
+			ThicknessBox.Text = CStr(9.5)
+			SupportBox.Text = CStr(130)
+			RuptureBox.Text = CStr(650)
 		Else
 			ThicknessLabel.Text = "Trial Thickness, h (cm)"
 			SupportLabel.Text = "Subgrade Modulus, k (kPa/mm)"
 			RuptureLabel.Text = "Modulus of Rupture, Sc (kPa)"
 			' Metric defaults are the English ones converted: 9.5 in × 2.54 = 24.13 cm, 130 ×
 			' 0.271 = 35.23 kPa/mm, 650 psi × 6.89 = 4478.5 kPa.
-			ThicknessBox.Text = VB6.Format(CDbl(24.13), "0.0")
-			SupportBox.Text = VB6.Format(CDbl(35.230000000000004), "0.0")
-			RuptureBox.Text = VB6.Format(CDbl(4478.5), "0")
+			ThicknessBox.Text = VB6.Format(24.13, "0.0")
+			SupportBox.Text = VB6.Format(35.23, "0.0")
+			RuptureBox.Text = VB6.Format(4478.5, "0")
 		End If
         Option1.Checked = False
         Option2.Checked = True
