@@ -47,7 +47,7 @@ Public Class frmMain1
     '****************************************************************************
     '  Open Input File
     '****************************************************************************
-    Private Sub mnuOpenFile_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenFile.Click
+    Private Sub mnuOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenFile.Click
 
         ' Reads a .DEF file strictly by line position, in the same order mnuSaveFile writes it.
         ' Any field added or moved in one routine must be changed in the other.
@@ -406,7 +406,7 @@ Public Class frmMain1
 
         Me.Close()
     End Sub
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmMain1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If blnChange Then
         End If
     End Sub
